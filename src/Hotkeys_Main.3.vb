@@ -306,6 +306,25 @@ Partial Public Class Hotkeys_Main
 
     End Sub
 
+    ''' <summary>
+    ''' Downloads the latest version number from the vendor's site and alerts whether it differs
+    ''' from Current_Version. Any failure of the download gives wUnabletoUpdate.
+    ''' </summary>
+    Private Sub oSettings_CheckUpdate()
+
+        Try
+            Dim Latest_Version As String = New System.Net.WebClient().DownloadString("http://www.software-vendor.example/hotkeys_version.txt").Trim()
+            If Latest_Version = Current_Version Then
+                Display_Alert(wUptoDate)
+            Else
+                Display_Alert(wUpdateAvailable & Latest_Version & wClickMeToView)
+            End If
+        Catch ex As Exception
+            Display_Alert(wUnabletoUpdate)
+        End Try
+
+    End Sub
+
     'TRANSLATION FUNCTIONS 
     Private Sub oSettings_ChangeLanguage()
 
@@ -582,6 +601,25 @@ Partial Public Class Hotkeys_Main
 #End Region ' SETTINGS FUNCTION COMPLETED 
 
 #Region "Hook Handles to All links and Buttons"
+    ''' <summary>
+    ''' Opens on the Home screen, then fills every text, list and setting for Current_Language, which
+    ''' the splash has loaded.
+    ''' </summary>
+    Private Sub Hotkeys_Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        oGraphics_Reset()
+        initiateTranslation()
+        If Settings_Update Then oSettings_CheckUpdate()
+    End Sub
+
+    ''' <summary>
+    ''' Alerts are shown in the tray icon's balloon, whose title and icon the designer sets. The
+    ''' balloon click handler reads BalloonTipText back.
+    ''' </summary>
+    Public Sub Display_Alert(ByVal Message As String)
+        Field_Taskbar.BalloonTipText = Message
+        Field_Taskbar.ShowBalloonTip(5000)
+    End Sub
+
     Private Sub Field_Menu_cmdHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Menu_cmdHome.Click
         oGraphics_SwitchField("Home")
     End Sub
@@ -627,6 +665,18 @@ Partial Public Class Hotkeys_Main
         System.Diagnostics.Process.Start("http://www.software-vendor.example/donate.html")
     End Sub
 
+    Private Sub Field_Settings_cmdHomepage_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Field_Settings_cmdHomepage.LinkClicked
+        System.Diagnostics.Process.Start("http://www.software-vendor.example/hotkeys.html")
+    End Sub
+
+    Private Sub Field_Settings_cmdChanges_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Field_Settings_cmdChanges.LinkClicked
+        System.Diagnostics.Process.Start("http://www.software-vendor.example/hotkeys_changelog.html")
+    End Sub
+
+    Private Sub Field_Settings_cmdMoreSoftware_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Field_Settings_cmdMoreSoftware.LinkClicked
+        System.Diagnostics.Process.Start("http://www.software-vendor.example/software.html")
+    End Sub
+
     Private Sub Field_Home_cmdFeedback_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Field_Home_cmdFeedback.LinkClicked
         System.Diagnostics.Process.Start("http://www.software-vendor.example/contact.html")
     End Sub
@@ -662,7 +712,7 @@ Partial Public Class Hotkeys_Main
     Private Sub Field_Taskbar_BalloonTipClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles Field_Taskbar.BalloonTipClicked
         ' Only a balloon announcing an update opens the page. Up-to-date and failure messages lack
         ' wUpdateAvailable, so clicking them does nothing.
-        If Field_Taskbar.BalloonTipText.Contains("Hotkeys") And Field_Taskbar.BalloonTipText.Contains(wUpdateAvailable) Then System.Diagnostics.Process.Start("www.software-vendor.example/hotkeys.html")
+        If Field_Taskbar.BalloonTipText.Contains(wUpdateAvailable) Then System.Diagnostics.Process.Start("www.software-vendor.example/hotkeys.html")
     End Sub
 
     ''' <summary>
@@ -676,6 +726,97 @@ Partial Public Class Hotkeys_Main
     Private Sub Field_Taskbar_cmdKeys_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Taskbar_cmdKeys.Click
         oGraphics_Show()
         oGraphics_SwitchField("Keys")
+    End Sub
+
+    'SETTINGS 
+    Private Sub Field_Settings_Updates_cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Settings_Updates_cmdUpdate.Click
+        oSettings_CheckUpdate()
+    End Sub
+
+    Private Sub Field_Settings_Data_cmdExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Settings_Data_cmdExport.Click
+        oSettings_Export()
+    End Sub
+
+    Private Sub Field_Settings_Data_cmdImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Settings_Data_cmdImport.Click
+        Dim Dialog As New FolderBrowserDialog
+        Dialog.RootFolder = Environment.SpecialFolder.MyComputer
+        Dialog.Description = "Import Hotkeys From Where?"
+        If Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then oSettings_Import(Dialog.SelectedPath)
+    End Sub
+
+    ''' <summary>
+    ''' Change Language is enabled only while the pick differs from Current_Language, and the picked
+    ''' language's flag is taken from the hidden img_UK and img_FR.
+    ''' </summary>
+    Private Sub List_Languages_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List_Languages.SelectedIndexChanged
+        Field_Settings_Languages_cmdChange.Enabled = Not (List_Languages.Text = Current_Language)
+        If List_Languages.Text = "French" Then
+            Field_Settings_Language_imgLanguage.BackgroundImage = img_FR.BackgroundImage
+        Else
+            Field_Settings_Language_imgLanguage.BackgroundImage = img_UK.BackgroundImage
+        End If
+    End Sub
+
+    Private Sub Field_Settings_Languages_cmdChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Settings_Languages_cmdChange.Click
+        oSettings_ChangeLanguage()
+    End Sub
+
+    'BACKUPS 
+    Private Sub Field_Backups_cmdCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Backups_cmdCreate.Click
+        oBackups_Create()
+    End Sub
+
+    Private Sub Field_Backups_cmdOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Backups_cmdOpen.Click
+        oBackups_Open()
+    End Sub
+
+    Private Sub List_Backups_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles List_Backups.MouseDoubleClick
+        oBackups_Open()
+    End Sub
+
+    Private Sub Field_Backups_pLeft_cmdRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Backups_pLeft_cmdRestore.Click
+        oBackups_Restore()
+    End Sub
+
+    ''' <summary>
+    ''' oBackups_Refresh shows the closed panel, with the list of backups, again.
+    ''' </summary>
+    Private Sub Field_Backups_pLeft_cmdCloseBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Backups_pLeft_cmdCloseBackup.Click
+        oBackups_Refresh()
+    End Sub
+
+    Private Sub Field_Backups_cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Backups_cmdDelete.Click
+        oBackups_Delete()
+    End Sub
+
+    'CREATE 
+    Private Sub Field_Create_cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Create_cmdSave.Click
+        oKeys_Save()
+    End Sub
+
+    Private Sub Field_Create_cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Create_cmdCancel.Click
+        oGraphics_Close()
+    End Sub
+
+    Private Sub Field_Create_cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Create_cmdBrowse.Click
+        If Dialog_Open.ShowDialog = Windows.Forms.DialogResult.OK Then Field_Create_txtOpen.Text = Dialog_Open.FileName
+    End Sub
+
+    ''' <summary>
+    ''' Fills the key list with the digits or the capital letters that Hotkeys_Input matches.
+    ''' oKeys_Edit and oCreation_Refresh set the key after the filter, so the key they set stays.
+    ''' </summary>
+    Private Sub Field_Create_txtFilter_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Create_txtFilter.SelectedIndexChanged
+        Field_Create_txtKey.Items.Clear()
+        If Field_Create_txtFilter.Text = "Number" Then
+            For Key As Integer = 0 To 9
+                Field_Create_txtKey.Items.Add(CStr(Key))
+            Next
+        Else
+            For Key As Integer = Asc("A") To Asc("Z")
+                Field_Create_txtKey.Items.Add(Chr(Key))
+            Next
+        End If
     End Sub
 
     'KEYS 
