@@ -36,13 +36,20 @@ Public Class Keys_Tests
         Assert.Equal(26, Main.Field_Create_txtKey.Items.Count)
         Assert.Equal("Z", Main.Field_Create_txtKey.Items(25).ToString())
 
-        Fill_Create("Notes", "Letter", "N", "/usr/bin/notes")
+        Fill_Create("Notes", "Letter", "N", "")
+        Dim Program As String = Marking_Script("notes")
+        Answer_Dialog(Sub(Dialog)
+                          Dialog.Controls.OfType(Of ComboBox).First(Function(Box) Box.DropDownStyle = ComboBoxStyle.DropDown).Text = Program
+                          Click_Button(Dialog, "Open")
+                      End Sub)
+        Raise_Input(Main.Field_Create_cmdBrowse, "OnClick", EventArgs.Empty)
+        Assert.Equal(Program, Main.Field_Create_txtOpen.Text)
         Main.Field_Create_txtEnable.Checked = False
         Main.Field_Create_cmdSave.PerformClick()
         Wait_Until(Function() Current_Group = "Keys")
 
         Assert.Equal("N", Data_File("Keys/Notes/Key.txt"))
-        Assert.Equal("/usr/bin/notes", Data_File("Keys/Notes/Launch.txt"))
+        Assert.Equal(Program, Data_File("Keys/Notes/Launch.txt"))
         Assert.Equal("False", Data_File("Keys/Notes/Active.txt"))
         Assert.Equal({"Notes"}, Main.List_Keys.Items.Cast(Of String))
         Assert.Equal("1 Hotkeys Created", Main.Field_Home_mHotkeys.Text)

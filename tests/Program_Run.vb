@@ -59,6 +59,13 @@ Module Program_Run
         Return File.ReadAllText(Location_Application & Location)
     End Function
 
+    Public Sub Write_Settings(ByVal Update As String, ByVal Language As String)
+        Directory.CreateDirectory(Location_Settings)
+        File.WriteAllText(Location_Settings & "Startup.txt", "False")
+        File.WriteAllText(Location_Settings & "Update.txt", Update)
+        File.WriteAllText(Location_Settings & "Language.txt", Language)
+    End Sub
+
     Public Sub Write_Key(ByVal Name As String, ByVal Key As String, ByVal Launch As String, Optional ByVal Active As String = "True")
         Directory.CreateDirectory(Location_Keys & Name)
         File.WriteAllText(Location_Keys & Name & "/Key.txt", Key)

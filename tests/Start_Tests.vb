@@ -18,10 +18,7 @@ Public Class Start_Tests
     <Fact>
     Public Sub Saved_Key_And_French_Are_Shown_At_Start()
         Dim Main As Hotkeys_Main = Start_Program(Sub()
-                                                     Directory.CreateDirectory(Location_Settings)
-                                                     File.WriteAllText(Location_Settings & "Startup.txt", "False")
-                                                     File.WriteAllText(Location_Settings & "Update.txt", "False")
-                                                     File.WriteAllText(Location_Settings & "Language.txt", "French")
+                                                     Write_Settings("False", "French")
                                                      Write_Key("Notes", "1", "/bin/true")
                                                  End Sub)
 

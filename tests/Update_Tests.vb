@@ -51,12 +51,7 @@ Public Class Update_Tests
     <Fact>
     Public Sub Start_Checks_When_Auto_Update_Is_On()
         Start_Site("1.3.0")
-        Start_Program(Sub()
-                          Directory.CreateDirectory(Location_Settings)
-                          File.WriteAllText(Location_Settings & "Startup.txt", "False")
-                          File.WriteAllText(Location_Settings & "Update.txt", "True")
-                          File.WriteAllText(Location_Settings & "Language.txt", "English")
-                      End Sub)
+        Start_Program(Sub() Write_Settings("True", "English"))
 
         Assert.Contains("[Version: 1.3.0]", Alert_Text())
     End Sub
