@@ -683,6 +683,7 @@ Partial Public Class Hotkeys_Main
 
     'TASKBAR 
     Private Sub Taskbar_cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Field_Taskbar_cmdExit.Click
+        Field_Taskbar.Dispose()
         Application.Exit()
     End Sub
 

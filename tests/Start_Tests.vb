@@ -48,4 +48,15 @@ Public Class Start_Tests
         Assert.True(Main.Visible)
     End Sub
 
+    <Fact>
+    Public Sub Exit_Application_Releases_The_Tray_Icon()
+        Dim Main As Hotkeys_Main = Start_Program()
+        Dim Released As Boolean = False
+        AddHandler Main.Field_Taskbar.Disposed, Sub() Released = True
+
+        Main.Field_Taskbar_cmdExit.PerformClick()
+
+        Assert.True(Released)
+    End Sub
+
 End Class
