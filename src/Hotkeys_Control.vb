@@ -65,13 +65,12 @@ Module Hotkeys_Control
     End Sub
 
     '----------Log File IO----------
+    ''' <summary>
+    ''' There is no Try, so a write that fails throws to the caller.
+    ''' </summary>
     Public Sub oLog_Create(ByVal Location As String, ByVal Value As String)
-        Try
-            ' False overwrites any existing file.
-            My.Computer.FileSystem.WriteAllText(Location_Application + Location, Value, False)
-        Catch ex As Exception
-
-        End Try
+        ' False overwrites any existing file.
+        My.Computer.FileSystem.WriteAllText(Location_Application + Location, Value, False)
     End Sub
 
     Public Sub oLog_Replace(ByVal Location As String, ByVal Value As String)
@@ -93,7 +92,7 @@ Module Hotkeys_Control
     End Sub
 
     Public Sub oLog_Delete(ByVal Location As String)
-        My.Computer.FileSystem.DeleteFile(Location_Application + Location, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, CType(-1, Microsoft.VisualBasic.FileIO.RecycleOption))
+        My.Computer.FileSystem.DeleteFile(Location_Application + Location, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
     End Sub
 
     ''' <summary>

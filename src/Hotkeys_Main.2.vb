@@ -105,6 +105,11 @@ Partial Public Class Hotkeys_Main
     End Sub
 
     Public Sub oGraphics_SwitchField(ByVal Field_Name)
+        ' A slide that is still running is finished first, so Current_Group is the screen it
+        ' brings in and no panel is left halfway.
+        Do While Graphics_OpeningField <> "" Or Graphics_ClosingField <> ""
+            oGraphics_Actions()
+        Loop
         ' Choosing the current screen starts no animation, but that screen's list is still
         ' refreshed below.
         If Current_Group <> Field_Name Then
@@ -138,6 +143,9 @@ Partial Public Class Hotkeys_Main
         Field_Backups.Location = New Point(360, 0)
         Field_Settings.Location = New Point(360, 0)
         Field_Create.Location = New Point(360, 0)
+        ' A slide still running is dropped, so none goes on from these positions.
+        Graphics_OpeningField = ""
+        Graphics_ClosingField = ""
 
         Current_Group = "Home"
         Field_Content_Title_lblTitle.Text = wHomeScreen
@@ -214,6 +222,7 @@ Partial Public Class Hotkeys_Main
 
             List_Keys.SelectedIndex = 0
         Catch ex As Exception
+            Display_Alert(wErrorOccured)
         End Try
     End Sub
 
@@ -254,8 +263,8 @@ Partial Public Class Hotkeys_Main
         Try
             ' A name that is already used is allowed only when it belongs to the hotkey being
             ' edited. The same rule applies to keys below. Both checks depend on the Used lists
-            ' filled by oKeys_Refresh.
-            If List_Used_Name.Items.Contains(Field_Create_txtName.Text) Then
+            ' filled by oKeys_Refresh. Names are found without regard to case, as folder names are.
+            If List_Used_Name.FindStringExact(Field_Create_txtName.Text) <> ListBox.NoMatches Then
                 If Current_Hotkey_Name = Field_Create_txtName.Text Then
                 Else
                     Display_Alert(wNameError)
@@ -284,10 +293,12 @@ Partial Public Class Hotkeys_Main
             oLog_Create("Keys/" & Field_Create_txtName.Text & "/Key.txt", Field_Create_txtKey.Text)
             oLog_Create("Keys/" & Field_Create_txtName.Text & "/Launch.txt", Field_Create_txtOpen.Text)
             oLog_Create("Keys/" & Field_Create_txtName.Text & "/Active.txt", CStr(Field_Create_txtEnable.Checked))
+            ' An edit that renames the hotkey removes its old folder once the new one is written.
+            If Current_Hotkey_Name <> "" And Current_Hotkey_Name <> Field_Create_txtName.Text Then oDirectory_Delete("Keys/" & Current_Hotkey_Name)
 
             oGraphics_SwitchField("Keys")
         Catch ex As Exception
-
+            Display_Alert(wErrorOccured)
         End Try
     End Sub
 
@@ -344,6 +355,7 @@ Partial Public Class Hotkeys_Main
             ' are no backup folders.
             If List_Backups.Items.Count = 0 Then List_Backups.Items.Add(wNoBackups)
         Catch ex As Exception
+            Display_Alert(wErrorOccured)
         End Try
     End Sub
 

@@ -100,10 +100,9 @@ Partial Public Class Hotkeys_Main
                     ViewBackupSelected = New DirectoryInfo(match) 'FIND DIRECTORY NAME 
                     List_ViewBackup.Items.Add(ViewBackupSelected.Name)
                 Next
-                ' If the backup holds no key folders, this throws. The empty catch then skips the
-                ' rest, so the closed panel stays shown.
+                ' A backup that holds no key folders shows the wEmptyBackup placeholder.
+                If List_ViewBackup.Items.Count = 0 Then List_ViewBackup.Items.Add(wEmptyBackup)
                 List_ViewBackup.SelectedIndex = 0
-                If List_Backups.Items.Count = 0 Then List_Backups.Items.Add(wEmptyBackup)
                 'SWITCH GRAPHICS AS NEEDED 
                 Field_Backups_pClosed.Visible = False
                 Field_Backups_pOpen.Visible = True
@@ -239,6 +238,7 @@ Partial Public Class Hotkeys_Main
         Try
             Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
             key.SetValue(name, path)
+            key.Close()
         Catch ex As Exception
         End Try
 
@@ -251,14 +251,15 @@ Partial Public Class Hotkeys_Main
             ' False means no exception when the value is already absent, so turning startup off
             ' twice does nothing.
             key.DeleteValue(name, False)
+            key.Close()
         Catch ex As Exception
         End Try
 
     End Sub
 
     ''' <summary>
-    ''' Copies the whole keys folder into a "Hotkeys" subfolder of the chosen location. Any failure
-    ''' is swallowed with no alert.
+    ''' Copies the whole keys folder into a "Hotkeys" subfolder of the chosen location. Any failure,
+    ''' such as a "Hotkeys" folder that is already there, gives an alert.
     ''' </summary>
     Private Sub oSettings_Export()
 
@@ -276,32 +277,37 @@ Partial Public Class Hotkeys_Main
                     'COPY SELECTION TO THE KEY BACKUP LOCATION 
                     My.Computer.FileSystem.CopyDirectory(Location_Keys, Selection & "/Hotkeys/")
                     Display_Alert(wOpSuccess)
-                ElseIf Not (DialogResult = "") Then
+                ElseIf Not (.SelectedPath = "") Then
                     Display_Alert(wBadLocation)
                 End If
             End With
         Catch ex As Exception
+            Display_Alert(wErrorOccured)
         End Try
 
     End Sub
     ''' <summary>
     ''' Replaces every key with the contents of Location. The confirmation comes first because the
-    ''' delete runs before the copy. If the copy then fails, the empty catch leaves the keys folder
-    ''' as the delete left it.
+    ''' current keys are deleted. Location is copied beside the keys before that delete, so a copy
+    ''' that fails leaves the keys as they were and gives an alert.
     ''' </summary>
     Private Sub oSettings_Import(ByVal Location As String)
 
         Try
             If MsgBox(wImportAlert, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                My.Computer.FileSystem.CopyDirectory(Location, Location_Application & "Import/")
                 'DELETE ALL CURRENT KEYS 
                 oDirectory_Delete("Keys/")
-                My.Computer.FileSystem.CopyDirectory(Location, Location_Keys)
+                My.Computer.FileSystem.MoveDirectory(Location_Application & "Import/", Location_Keys)
                 Display_Alert(wOpSuccess)
                 'REPOPULATE KEYS LIST
                 oKeys_Refresh()
             End If
 
         Catch ex As Exception
+            oDirectory_Delete("Import/")
+            oKeys_Refresh()
+            Display_Alert(wErrorOccured)
         End Try
 
     End Sub

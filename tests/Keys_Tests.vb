@@ -80,7 +80,7 @@ Public Class Keys_Tests
     End Sub
 
     <Fact>
-    Public Sub Edit_Fills_The_Form_And_Saves_On_The_Same_Name_And_Key()
+    Public Sub Edit_Fills_The_Form_And_Saves_On_The_Same_Or_A_New_Name()
         Dim Main As Hotkeys_Main = Start_Program(Sub() Write_Key("Notes", "N", "/usr/bin/notes"))
         Go_To(Main.Field_Menu_cmdKeys, "Keys")
 
@@ -95,6 +95,14 @@ Public Class Keys_Tests
         Main.Field_Create_txtOpen.Text = "/usr/bin/editor"
         Go_To(Main.Field_Create_cmdSave, "Keys")
         Assert.Equal("/usr/bin/editor", Data_File("Keys/Notes/Launch.txt"))
+
+        Main.List_Keys.Text = "Notes"
+        Go_To(Main.Field_Keys_cmdEdit, "Create")
+        Main.Field_Create_txtName.Text = "Editor"
+        Go_To(Main.Field_Create_cmdSave, "Keys")
+        Assert.False(Directory.Exists(Location_Keys & "Notes"))
+        Assert.Equal("N", Data_File("Keys/Editor/Key.txt"))
+        Assert.Equal({"Editor"}, Main.List_Keys.Items.Cast(Of String))
     End Sub
 
     <Fact>

@@ -95,7 +95,7 @@ Module Program_Run
     Public Sub Answer_Dialog(ByVal Answer As Action(Of Form))
         Dim Timer As New Timer With {.Interval = 50}
         AddHandler Timer.Tick, Sub()
-                                   Dim Dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(Open_Form) Open_Form.Visible AndAlso Open_Form.GetType().Assembly Is GetType(Form).Assembly)
+                                   Dim Dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(Open_Form) Open_Form.Visible AndAlso Open_Form.Modal)
                                    If Dialog Is Nothing Then Exit Sub
                                    Timer.Dispose()
                                    Answer(Dialog)

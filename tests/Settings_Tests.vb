@@ -63,6 +63,15 @@ Public Class Settings_Tests
         Assert.Equal({"Mail"}, Directory.GetDirectories(Location_Keys).Select(Function(Folder) Path.GetFileName(Folder)))
         Assert.Equal({"Mail"}, Main.List_Keys.Items.Cast(Of String))
         Assert.Equal("1 Hotkeys Created", Main.Field_Home_mHotkeys.Text)
+
+        ' The program's own folder can't be copied into itself: the import fails and keeps the keys.
+        Answer_Folder(Path.GetFullPath(Location_Application))
+        Answer_Dialog(Sub(Question) Click_Button(Question, "Yes"))
+        Main.Field_Settings_Data_cmdImport.PerformClick()
+
+        Assert.Equal("/usr/bin/mail", Data_File("Keys/Mail/Launch.txt"))
+        Assert.Equal({"Mail"}, Main.List_Keys.Items.Cast(Of String))
+        Assert.Equal("An error occured, please try again...", Alert_Text())
     End Sub
 
     <Fact>

@@ -32,8 +32,12 @@ Public Class Start_Tests
     Public Sub Menus_Move_Between_Screens_And_Close_Steps_Back()
         Dim Main As Hotkeys_Main = Start_Program()
 
+        ' A second choice while a slide still runs ends on that screen, the first one slid away.
+        Main.Field_Menu_cmdKeys.PerformClick()
+        Wait_Until(Function() Main.Field_Keys.Location.X < 360)
         Go_To(Main.Field_Menu_cmdBackups, "Backups")
         Assert.Equal("Backup Utility", Main.Field_Content_Title_lblTitle.Text)
+        Assert.Equal(360, Main.Field_Keys.Location.X)
         Go_To(Main.Field_Taskbar_cmdSettings, "Settings")
         Go_To(Main.Field_Menu_cmdKeys, "Keys")
         Go_To(Main.Field_Keys_cmdNew, "Create")
