@@ -43,13 +43,13 @@ Public Class Hotkeys_Input
     End Sub
 
     Private Sub txtInput_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtInput.KeyDown
-        ' e.KeyValue holds Windows virtual-key codes. 48 to 57 are the digit keys 0 to 9 and 65 to
-        ' 90 are the letters A to Z, matched against the uppercase entries in List_Key. Any other
-        ' key, such as Shift or Escape, matches no case and drops through to Me.Close, so it
-        ' dismisses the popup. An assigned letter or digit launches its entry and then closes. An
-        ' unassigned one exits early and leaves the popup open.
+        ' e.KeyValue holds Windows virtual-key codes. Keys.D0 to Keys.D9 are the digit keys 0 to 9
+        ' and Keys.A to Keys.Z are the letters, matched against the uppercase entries in List_Key.
+        ' Any other key, such as Shift or Escape, matches no case and drops through to Me.Close, so
+        ' it dismisses the popup. An assigned letter or digit launches its entry and then closes.
+        ' An unassigned one exits early and leaves the popup open.
         Select Case e.KeyValue
-            Case 49
+            Case Keys.D1
                 If List_Key.Items.Contains("1") = True Then
                     ' Setting Text on a ListBox selects the item with that text. The name is then
                     ' taken from the same index in List_Name, so both lists must stay parallel,
@@ -62,7 +62,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 50
+            Case Keys.D2
                 If List_Key.Items.Contains("2") = True Then
                     List_Key.Text = "2"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -72,7 +72,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 51
+            Case Keys.D3
                 If List_Key.Items.Contains("3") = True Then
                     List_Key.Text = "3"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -82,7 +82,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 52
+            Case Keys.D4
                 If List_Key.Items.Contains("4") = True Then
                     List_Key.Text = "4"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -92,7 +92,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 53
+            Case Keys.D5
                 If List_Key.Items.Contains("5") = True Then
                     List_Key.Text = "5"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -102,7 +102,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 54
+            Case Keys.D6
                 If List_Key.Items.Contains("6") = True Then
                     List_Key.Text = "6"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -112,7 +112,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 55
+            Case Keys.D7
                 If List_Key.Items.Contains("7") = True Then
                     List_Key.Text = "7"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -122,7 +122,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 56
+            Case Keys.D8
                 If List_Key.Items.Contains("8") = True Then
                     List_Key.Text = "8"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -132,7 +132,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 57
+            Case Keys.D9
                 If List_Key.Items.Contains("9") = True Then
                     List_Key.Text = "9"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -142,7 +142,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 48
+            Case Keys.D0
                 If List_Key.Items.Contains("0") = True Then
                     List_Key.Text = "0"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -152,7 +152,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 65
+            Case Keys.A
                 If List_Key.Items.Contains("A") = True Then
                     List_Key.Text = "A"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -162,7 +162,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 66
+            Case Keys.B
                 If List_Key.Items.Contains("B") = True Then
                     List_Key.Text = "B"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -172,7 +172,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 67
+            Case Keys.C
                 If List_Key.Items.Contains("C") = True Then
                     List_Key.Text = "C"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -182,7 +182,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 68
+            Case Keys.D
                 If List_Key.Items.Contains("D") = True Then
                     List_Key.Text = "D"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -192,7 +192,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 69
+            Case Keys.E
                 If List_Key.Items.Contains("E") = True Then
                     List_Key.Text = "E"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -202,7 +202,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 70
+            Case Keys.F
                 If List_Key.Items.Contains("F") = True Then
                     List_Key.Text = "F"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -212,7 +212,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 71
+            Case Keys.G
                 If List_Key.Items.Contains("G") = True Then
                     List_Key.Text = "G"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -222,7 +222,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 72
+            Case Keys.H
                 If List_Key.Items.Contains("H") = True Then
                     List_Key.Text = "H"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -232,7 +232,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 73
+            Case Keys.I
                 If List_Key.Items.Contains("I") = True Then
                     List_Key.Text = "I"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -242,7 +242,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 74
+            Case Keys.J
                 If List_Key.Items.Contains("J") = True Then
                     List_Key.Text = "J"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -252,7 +252,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 75
+            Case Keys.K
                 If List_Key.Items.Contains("K") = True Then
                     List_Key.Text = "K"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -262,7 +262,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 76
+            Case Keys.L
                 If List_Key.Items.Contains("L") = True Then
                     List_Key.Text = "L"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -272,7 +272,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 77
+            Case Keys.M
                 If List_Key.Items.Contains("M") = True Then
                     List_Key.Text = "M"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -282,7 +282,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 78
+            Case Keys.N
                 If List_Key.Items.Contains("N") = True Then
                     List_Key.Text = "N"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -292,7 +292,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 79
+            Case Keys.O
                 If List_Key.Items.Contains("O") = True Then
                     List_Key.Text = "O"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -302,7 +302,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 80
+            Case Keys.P
                 If List_Key.Items.Contains("P") = True Then
                     List_Key.Text = "P"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -312,7 +312,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 81
+            Case Keys.Q
                 If List_Key.Items.Contains("Q") = True Then
                     List_Key.Text = "Q"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -322,7 +322,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 82
+            Case Keys.R
                 If List_Key.Items.Contains("R") = True Then
                     List_Key.Text = "R"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -332,7 +332,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 83
+            Case Keys.S
                 If List_Key.Items.Contains("S") = True Then
                     List_Key.Text = "S"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -342,7 +342,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 84
+            Case Keys.T
                 If List_Key.Items.Contains("T") = True Then
                     List_Key.Text = "T"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -352,7 +352,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 85
+            Case Keys.U
                 If List_Key.Items.Contains("U") = True Then
                     List_Key.Text = "U"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -362,7 +362,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 86
+            Case Keys.V
                 If List_Key.Items.Contains("V") = True Then
                     List_Key.Text = "V"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -372,7 +372,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 87
+            Case Keys.W
                 If List_Key.Items.Contains("W") = True Then
                     List_Key.Text = "W"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -382,7 +382,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 88
+            Case Keys.X
                 If List_Key.Items.Contains("X") = True Then
                     List_Key.Text = "X"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -392,7 +392,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 89
+            Case Keys.Y
                 If List_Key.Items.Contains("Y") = True Then
                     List_Key.Text = "Y"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
@@ -402,7 +402,7 @@ Public Class Hotkeys_Input
                     txtInput.Focus()
                     Exit Sub
                 End If
-            Case 90
+            Case Keys.Z
                 If List_Key.Items.Contains("Z") = True Then
                     List_Key.Text = "Z"
                     List_Name.SelectedIndex = List_Key.SelectedIndex
