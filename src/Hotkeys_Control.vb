@@ -100,10 +100,8 @@ Module Hotkeys_Control
     ''' </summary>
     Public Sub oLog_Load(ByVal Location As String)
         Dim Files As String
-        Dim Read As System.IO.StreamReader
-        Dim Open As String = Location_Application + Location
+        Dim Read As New System.IO.StreamReader(Location_Application + Location)
 
-        Read = New System.IO.StreamReader(Open)
         Files = Read.ReadToEnd
         Read.Close()
         Log_Data = Files

@@ -88,10 +88,9 @@ Partial Public Class Hotkeys_Main
             If List_Backups.Text = "" Or List_Backups.Text.Contains(">") Then
                 Display_Alert(wNoSelBackup)
             Else
-                Dim Rdirectory As String = Location_Backups & List_Backups.Text 'STORE DATE OF SELECTED BACKUP
                 ' Each key is stored as its own folder, so the folder names listed here are the
                 ' key names inside the backup.
-                Dim VBackupSelected As String() = Directory.GetDirectories(Rdirectory) ' ARRAY TO STORE ALL DIRECTORIES INSIDE SELECTED BACKUP
+                Dim VBackupSelected As String() = Directory.GetDirectories(Location_Backups & List_Backups.Text) ' ARRAY TO STORE ALL DIRECTORIES INSIDE SELECTED BACKUP
                 Dim ViewBackupSelected As DirectoryInfo ' OBJECT TO ADD DIRECTORIES TO LISTBOX
 
                 'CLEAR LISTBOX AND REPOPULATE 
@@ -118,7 +117,7 @@ Partial Public Class Hotkeys_Main
             ' Same selection rule as oBackups_Open, so a placeholder entry is never passed to the
             ' delete.
             If List_Backups.Text.Contains(">") Or List_Backups.Text = "" Then
-                Display_Alert((wNoSelBackup))
+                Display_Alert(wNoSelBackup)
             Else
                 oDirectory_Delete("Backups/" & List_Backups.Text)
                 oBackups_Refresh()
@@ -140,7 +139,7 @@ Partial Public Class Hotkeys_Main
             If List_Keys.Items.Contains(List_ViewBackup.Text) Then
                 Display_Alert(wKeyExists)
             Else
-                My.Computer.FileSystem.CopyDirectory("C:/Veldetia/Hotkeys/Backups/" & List_Backups.Text & "/" & List_ViewBackup.Text & "/", "C:/Veldetia/Hotkeys/Keys/" & List_ViewBackup.Text)
+                My.Computer.FileSystem.CopyDirectory(Location_Backups & List_Backups.Text & "/" & List_ViewBackup.Text & "/", Location_Keys & List_ViewBackup.Text)
                 Display_Alert(wOpSuccess)
             End If
         Catch ex As Exception
@@ -271,11 +270,8 @@ Partial Public Class Hotkeys_Main
                 .Description = "Export Hotkeys Where?"
 
                 If .ShowDialog = Windows.Forms.DialogResult.OK Then
-                    Dim Selection As String
-                    Selection = .SelectedPath
-
                     'COPY SELECTION TO THE KEY BACKUP LOCATION 
-                    My.Computer.FileSystem.CopyDirectory(Location_Keys, Selection & "/Hotkeys/")
+                    My.Computer.FileSystem.CopyDirectory(Location_Keys, .SelectedPath & "/Hotkeys/")
                     Display_Alert(wOpSuccess)
                 ElseIf Not (.SelectedPath = "") Then
                     Display_Alert(wBadLocation)
