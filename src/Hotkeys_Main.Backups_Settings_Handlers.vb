@@ -12,43 +12,43 @@ Partial Public Class Hotkeys_Main
     ''' backup names do not change with the interface language or the system culture.
     ''' </summary>
     Private Sub oBackups_Generate()
-        Dim mProduct As String = ""
+        Dim mMonth As String = ""
 
         'FIND MONTH OF YEAR SAVED IN 
         Select Case Date.Today.Month
             Case Is = 1
-                mProduct = "January"
+                mMonth = "January"
             Case Is = 2
-                mProduct = "February"
+                mMonth = "February"
             Case Is = 3
-                mProduct = "March"
+                mMonth = "March"
             Case Is = 4
-                mProduct = "April"
+                mMonth = "April"
             Case Is = 5
-                mProduct = "May"
+                mMonth = "May"
             Case Is = 6
-                mProduct = "June"
+                mMonth = "June"
             Case Is = 7
-                mProduct = "July"
+                mMonth = "July"
             Case Is = 8
-                mProduct = "August"
+                mMonth = "August"
             Case Is = 9
-                mProduct = "September"
+                mMonth = "September"
             Case Is = 10
-                mProduct = "October"
+                mMonth = "October"
             Case Is = 11
-                mProduct = "November"
+                mMonth = "November"
             Case Is = 12
-                mProduct = "December"
+                mMonth = "December"
             Case Else
                 Exit Sub
         End Select
 
         ' The padding keeps the day part two digits wide, giving every name the same layout.
         If Date.Today.Day < 10 Then
-            Current_Date = "0" & Date.Today.Day & " " & mProduct & " " & Date.Today.Year
+            Current_Date = "0" & Date.Today.Day & " " & mMonth & " " & Date.Today.Year
         Else
-            Current_Date = Date.Today.Day & " " & mProduct & " " & Date.Today.Year
+            Current_Date = Date.Today.Day & " " & mMonth & " " & Date.Today.Year
         End If
         Field_Backups_pClosed.Visible = True
         Field_Backups_pOpen.Visible = False
@@ -658,7 +658,7 @@ Partial Public Class Hotkeys_Main
     ''' <summary>
     ''' Opens Settings at the tab with index 3, the fourth tab, since tab indexes start at 0.
     ''' </summary>
-    Private Sub Field_Home_cmdView_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Field_Home_cmdLanguage.LinkClicked
+    Private Sub Field_Home_cmdLanguage_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Field_Home_cmdLanguage.LinkClicked
         oGraphics_SwitchField("Settings")
         Field_Settings_TabControl.SelectedIndex = 3
     End Sub
